@@ -130,6 +130,7 @@ Public Class clsXML
 
             myOutput = myOutput & "<groupid>" & RemoveIllegalCharacters(CStr(mdlData.ExternalStandards(i).GroupID)) & "</groupid>" & vbNewLine
             myOutput = myOutput & "<name>" & RemoveIllegalCharacters(mdlData.ExternalStandards(i).ExternalGroup) & "</name>" & vbNewLine
+            myOutput = myOutput & "<description>" & RemoveIllegalCharacters(mdlData.ExternalStandards(i).ExternalGroupDescription) & "</description>" & vbNewLine
 
             ' A group whose Standard array is Nothing is written with no standards elements. It
             ' reads back with an empty array.
@@ -288,6 +289,7 @@ Public Class clsXML
                 'Get the external group information
                 .GroupID = CLng(ReplaceIllegalCharacters(myElement.Item("groupid").InnerText))
                 .ExternalGroup = CStr(ReplaceIllegalCharacters(myElement.Item("name").InnerText))
+                .ExternalGroupDescription = CStr(ReplaceIllegalCharacters(myElement.Item("description").InnerText))
 
                 'Get the standards sub-nodes
                 Dim standardNodes As System.Xml.XmlNodeList = myElement.SelectNodes("standards")

@@ -156,6 +156,114 @@ Public Class frmPrintOutcomeSummary
 
     End Function
 
+    Private Sub CreateCOS()
+        Me.wbReport.DocumentText = CourseSummaryHeader(False) & CourseSummaryExternalStandards() & CourseSummaryStandards(False) & LearningPlanComplete()
+    End Sub
+
+    Private Sub CreateCOSNotes()
+        Me.wbReport.DocumentText = CourseSummaryHeader(True) & CourseSummaryExternalStandards() & CourseSummaryStandards(True) & LearningPlanComplete()
+    End Sub
+
+    Private Function CourseSummaryRow(ByVal Caption As String, ByVal Value As String) As String
+        Return "<tr><td width='200px' valign='top'><strong>" & Caption & "</strong></td><td valign='top'>" & Value & "</td></tr>"
+    End Function
+
+    ''' <summary>
+    ''' The Course Summary header: the course table and description, and with Notes the course
+    ''' notes. Text is added as raw HTML, as in the lesson report.
+    ''' </summary>
+    Public Function CourseSummaryHeader(ByVal Notes As Boolean) As String
+        Dim newReportString As String
+
+        newReportString = "<html>"
+        newReportString = newReportString & "<head>"
+        newReportString = newReportString & "<title>Course Summary</title>"
+        newReportString = newReportString & "</head>"
+        newReportString = newReportString & "<body style='padding: 20px;'>"
+        newReportString = newReportString & "<h1>Course Summary</h1>"
+        newReportString = newReportString & "<hr/>"
+        newReportString = newReportString & "<br/>"
+        newReportString = newReportString & "<table width='700' border='0'>"
+        newReportString = newReportString & CourseSummaryRow("Institution:", mdlData.Institution.InstitutionName)
+        newReportString = newReportString & CourseSummaryRow("Course Name:", mdlData.Course.CourseName)
+        newReportString = newReportString & CourseSummaryRow("Course Number:", mdlData.Course.CourseNumber)
+        newReportString = newReportString & CourseSummaryRow("Instructor:", mdlData.Instructor.Name)
+        newReportString = newReportString & CourseSummaryRow("Credit Hours:", mdlData.Course.CreditHours)
+        newReportString = newReportString & CourseSummaryRow("Contact Hours:", mdlData.Course.ContactHours)
+        newReportString = newReportString & CourseSummaryRow("Prerequisite:", mdlData.Course.PreRequisite)
+        newReportString = newReportString & "</table>"
+        newReportString = newReportString & "<br/>"
+        newReportString = newReportString & "<strong>Course Description:</strong><br/>" & mdlData.Course.Description & "<br/><br/>"
+        If Notes Then
+            newReportString = newReportString & "<strong>Course Notes:</strong><br/>" & mdlData.Course.Notes & "<br/><br/>"
+        End If
+
+        Return newReportString
+    End Function
+
+    ''' <summary>
+    ''' Lists each group that has at least one included standard, with those standards only.
+    ''' </summary>
+    Public Function CourseSummaryExternalStandards() As String
+        Dim newReportString As String = ""
+        For i = 0 To mdlData.ExternalStandards.Length - 1
+            Dim standardList As String = ""
+            If Not IsNothing(mdlData.ExternalStandards(i).Standard) Then
+                For Each Standard In mdlData.ExternalStandards(i).Standard
+                    If Standard.Include Then
+                        standardList = standardList & "<li>" & Standard.Standard & ": " & Standard.Description & "</li>"
+                    End If
+                Next
+            End If
+            If standardList <> "" Then
+                newReportString = newReportString & "<h3>" & mdlData.ExternalStandards(i).ExternalGroup & "</h3><ul>" & standardList & "</ul>"
+            End If
+        Next
+        If newReportString <> "" Then
+            newReportString = "<h2>External Standards</h2>" & newReportString
+        End If
+        Return newReportString
+    End Function
+
+    ''' <summary>
+    ''' Nests each competency's learning objectives (Link = its LevelID) and each objective's
+    ''' performance standards beneath it; with Notes each item's notes follow its name.
+    ''' </summary>
+    Public Function CourseSummaryStandards(ByVal Notes As Boolean) As String
+        Dim newReportString As String = "<h2>" & mdlSettings.Level1Standard & "</h2><ul>"
+        For Each Level1 In mdlData.CourseLevel1
+            Dim level2List As String = ""
+            For Each Level2 In mdlData.CourseLevel2
+                If Level2.Link = CStr(Level1.LevelID) Then
+                    Dim level3List As String = ""
+                    For Each Level3 In mdlData.CourseLevel3
+                        If Level3.Link = CStr(Level2.LevelID) Then
+                            level3List = level3List & "<li>" & CourseSummaryItem(Level3, Notes) & "</li>"
+                        End If
+                    Next
+                    level2List = level2List & "<li>" & CourseSummaryItem(Level2, Notes)
+                    If level3List <> "" Then
+                        level2List = level2List & "<br/><strong>" & mdlSettings.Level3Standard & "</strong><ul>" & level3List & "</ul>"
+                    End If
+                    level2List = level2List & "</li>"
+                End If
+            Next
+            newReportString = newReportString & "<li>" & CourseSummaryItem(Level1, Notes)
+            If level2List <> "" Then
+                newReportString = newReportString & "<br/><strong>" & mdlSettings.Level2Standard & "</strong><ul>" & level2List & "</ul>"
+            End If
+            newReportString = newReportString & "</li>"
+        Next
+        Return newReportString & "</ul>"
+    End Function
+
+    Private Function CourseSummaryItem(ByVal Item As Competency, ByVal Notes As Boolean) As String
+        If Notes Then
+            Return Item.Name & "<br/><em>" & Item.Notes & "</em>"
+        End If
+        Return Item.Name
+    End Function
+
     Public Function LearningPlanComplete() As String
         'Returns the footer
         Dim newReportString As String

@@ -40,6 +40,7 @@ Partial Class mdiMain
         Me.mnuBackgroundDropDown = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuExternalGroups = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuInstructor = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuInstitution = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuActivitiyDropDown = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuFileActivity = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuReportsDropDown = New System.Windows.Forms.ToolStripMenuItem()
@@ -47,6 +48,7 @@ Partial Class mdiMain
         Me.mnuLearningPlans = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolTip = New System.Windows.Forms.ToolTip(Me.components)
         Me.mnuOutcomeSummaryNotes = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuAnalyzeCurriculum = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -143,7 +145,7 @@ Partial Class mdiMain
         '
         'mnuBackgroundDropDown
         '
-        Me.mnuBackgroundDropDown.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuExternalGroups, Me.mnuInstructor})
+        Me.mnuBackgroundDropDown.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuExternalGroups, Me.mnuInstructor, Me.mnuInstitution})
         Me.mnuBackgroundDropDown.Name = "mnuBackgroundDropDown"
         Me.mnuBackgroundDropDown.Size = New System.Drawing.Size(89, 20)
         Me.mnuBackgroundDropDown.Text = "Course Setup"
@@ -160,6 +162,12 @@ Partial Class mdiMain
         Me.mnuInstructor.Size = New System.Drawing.Size(156, 22)
         Me.mnuInstructor.Text = "Instructor"
         '
+        'mnuInstitution
+        '
+        Me.mnuInstitution.Name = "mnuInstitution"
+        Me.mnuInstitution.Size = New System.Drawing.Size(156, 22)
+        Me.mnuInstitution.Text = "Institution"
+        '
         'mnuActivitiyDropDown
         '
         Me.mnuActivitiyDropDown.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFileActivity})
@@ -175,7 +183,7 @@ Partial Class mdiMain
         '
         'mnuReportsDropDown
         '
-        Me.mnuReportsDropDown.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuOutcomeSummary, Me.mnuOutcomeSummaryNotes, Me.mnuLearningPlans})
+        Me.mnuReportsDropDown.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuOutcomeSummary, Me.mnuOutcomeSummaryNotes, Me.mnuLearningPlans, Me.mnuAnalyzeCurriculum})
         Me.mnuReportsDropDown.Name = "mnuReportsDropDown"
         Me.mnuReportsDropDown.Size = New System.Drawing.Size(59, 20)
         Me.mnuReportsDropDown.Text = "Reports"
@@ -197,6 +205,12 @@ Partial Class mdiMain
         Me.mnuOutcomeSummaryNotes.Name = "mnuOutcomeSummaryNotes"
         Me.mnuOutcomeSummaryNotes.Size = New System.Drawing.Size(207, 22)
         Me.mnuOutcomeSummaryNotes.Text = "Course Summary - Notes"
+        '
+        'mnuAnalyzeCurriculum
+        '
+        Me.mnuAnalyzeCurriculum.Name = "mnuAnalyzeCurriculum"
+        Me.mnuAnalyzeCurriculum.Size = New System.Drawing.Size(207, 22)
+        Me.mnuAnalyzeCurriculum.Text = "Analyze Curriculum"
         '
         'mdiMain
         '
@@ -241,5 +255,7 @@ Partial Class mdiMain
     Friend WithEvents mnuOutcomeSummary As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuLearningPlans As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuOutcomeSummaryNotes As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInstitution As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAnalyzeCurriculum As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -58,7 +58,7 @@ Public Class mdiMain
         frmInstructor.Show()
         frmInstructor.BringToFront()
     End Sub
-    Private Sub mnuInstitution_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuInstitution_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInstitution.Click
         frmInstitution.MdiParent = Me
         frmInstitution.Show()
         frmInstitution.BringToFront()
@@ -169,7 +169,7 @@ Public Class mdiMain
         mnuReportsDropDown.Visible = IsVisible
     End Sub
 
-    Private Sub mnuAnalyzeCurriculum_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mnuAnalyzeCurriculum_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuAnalyzeCurriculum.Click
         frmAnalyze.MdiParent = Me
         frmAnalyze.Show()
         frmAnalyze.BringToFront()
