@@ -108,9 +108,9 @@ Partial Class frmLearningPlan
         '
         'txtName
         '
-        Me.txtName.Location = New System.Drawing.Point(340, 6)
+        Me.txtName.Location = New System.Drawing.Point(355, 6)
         Me.txtName.Name = "txtName"
-        Me.txtName.Size = New System.Drawing.Size(450, 20)
+        Me.txtName.Size = New System.Drawing.Size(435, 20)
         Me.txtName.TabIndex = 5
         '
         'Label3
@@ -124,11 +124,11 @@ Partial Class frmLearningPlan
         '
         'txtOverview
         '
-        Me.txtOverview.Location = New System.Drawing.Point(340, 32)
+        Me.txtOverview.Location = New System.Drawing.Point(355, 32)
         Me.txtOverview.Multiline = True
         Me.txtOverview.Name = "txtOverview"
         Me.txtOverview.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.txtOverview.Size = New System.Drawing.Size(450, 50)
+        Me.txtOverview.Size = New System.Drawing.Size(435, 50)
         Me.txtOverview.TabIndex = 6
         '
         'lblCompetencies
@@ -144,9 +144,9 @@ Partial Class frmLearningPlan
         '
         Me.clbCompetencies.CheckOnClick = True
         Me.clbCompetencies.FormattingEnabled = True
-        Me.clbCompetencies.Location = New System.Drawing.Point(340, 88)
+        Me.clbCompetencies.Location = New System.Drawing.Point(355, 88)
         Me.clbCompetencies.Name = "clbCompetencies"
-        Me.clbCompetencies.Size = New System.Drawing.Size(450, 64)
+        Me.clbCompetencies.Size = New System.Drawing.Size(435, 64)
         Me.clbCompetencies.TabIndex = 7
         '
         'Label4
@@ -162,9 +162,9 @@ Partial Class frmLearningPlan
         '
         Me.dgvActivities.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvActivities.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ActivityName, Me.ActivityNotes})
-        Me.dgvActivities.Location = New System.Drawing.Point(340, 158)
+        Me.dgvActivities.Location = New System.Drawing.Point(355, 158)
         Me.dgvActivities.Name = "dgvActivities"
-        Me.dgvActivities.Size = New System.Drawing.Size(450, 100)
+        Me.dgvActivities.Size = New System.Drawing.Size(435, 100)
         Me.dgvActivities.TabIndex = 8
         '
         'Label5
@@ -180,9 +180,9 @@ Partial Class frmLearningPlan
         '
         Me.dgvAssessments.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvAssessments.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.AssessmentName, Me.AssessmentScale, Me.AssessmentNotes})
-        Me.dgvAssessments.Location = New System.Drawing.Point(340, 264)
+        Me.dgvAssessments.Location = New System.Drawing.Point(355, 264)
         Me.dgvAssessments.Name = "dgvAssessments"
-        Me.dgvAssessments.Size = New System.Drawing.Size(450, 100)
+        Me.dgvAssessments.Size = New System.Drawing.Size(435, 100)
         Me.dgvAssessments.TabIndex = 9
         '
         'btnSave

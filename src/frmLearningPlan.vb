@@ -31,7 +31,8 @@ Public Class frmLearningPlan
         dgvAssessments.Rows.Clear()
         clbCompetencies.Items.Clear()
         For i = 0 To CourseLevel1.Length - 1
-            clbCompetencies.Items.Add(CourseLevel1(i), Index > -1 AndAlso Array.IndexOf(LearningPlan(Index).StandardLinks, CourseLevel1(i).LevelID) > -1)
+            clbCompetencies.Items.Add(CourseLevel1(i))
+            clbCompetencies.SetItemChecked(i, Index > -1 AndAlso Array.IndexOf(LearningPlan(Index).StandardLinks, CourseLevel1(i).LevelID) > -1)
         Next i
         If Index > -1 Then
             With LearningPlan(Index)
