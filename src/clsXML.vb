@@ -250,7 +250,11 @@ Public Class clsXML
         'Write the myOutput string to the file
         myWriter = My.Computer.FileSystem.OpenTextFileWriter(mdlSettings.XMLFileName, False)
         ' False overwrites the whole file rather than appending to it.
-        myWriter.Write(myOutput) : myWriter.Close()
+        Try
+            myWriter.Write(myOutput)
+        Finally
+            myWriter.Close()
+        End Try
 
         'update the form title
         mdiMain.Text = "Velrerel Curriculum Design - " & mdlSettings.XMLFileName

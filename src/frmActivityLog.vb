@@ -47,6 +47,7 @@ Public Class frmActivityLog
     Private Sub SelectCell(ActivityID As Integer)
         For i = 0 To dgvActivities.Rows.Count - 1
             If ActivityID = dgvActivities.Rows(i).Cells(3).Value Then
+                dgvActivities.CurrentCell = dgvActivities.Rows(i).Cells(0)
                 dgvActivities.Rows(i).Selected = True
                 Exit For
             End If
@@ -82,6 +83,7 @@ Public Class frmActivityLog
                         ActivityLog(i2) = ActivityLog(i2 + 1)
                     Next i2
                     ReDim Preserve ActivityLog(0 To ActivityLog.Length - 2)
+                    SaveData()
                     LoadActivityLog()
                     If ActivityLog.Length > 0 Then
                         SelectCell(0)

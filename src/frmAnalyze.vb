@@ -125,7 +125,7 @@ Public Class frmAnalyze
                 .Cells(1).Value = "Missing"
                 .Cells(1).Style.BackColor = ColorBad
                 .Cells(0).Style.BackColor = ColorBad
-            ElseIf mdlData.CourseLevel1.Length < 3 AndAlso mdlData.CourseLevel1.Length < (mdlData.Course.CreditHours * 3) Then
+            ElseIf mdlData.CourseLevel1.Length < 3 OrElse mdlData.CourseLevel1.Length < (mdlData.Course.CreditHours * 3) Then
                 .Cells(1).Value = mdlData.CourseLevel1.Length & " Entered"
                 .Cells(1).Style.BackColor = ColorMedium
                 .Cells(0).Style.BackColor = ColorMedium

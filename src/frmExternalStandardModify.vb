@@ -29,7 +29,7 @@ Public Class frmExternalStandardModify
         bolChanged = False
     End Sub
 
-    Private Sub FormValueChange(sender As Object, e As EventArgs) Handles txtStandard.TextChanged, txtDetail.TextChanged
+    Private Sub FormValueChange(sender As Object, e As EventArgs) Handles txtStandard.TextChanged, txtDetail.TextChanged, chkInclude.CheckedChanged
         bolChanged = True
     End Sub
 

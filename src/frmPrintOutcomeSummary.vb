@@ -3,7 +3,7 @@ Imports System.IO.Directory
 
 Public Class frmPrintOutcomeSummary
     ''' <summary>
-    ''' Holds the user's previous print header and footer between load and leave, so they can be
+    ''' Holds the user's previous print header and footer between load and leave or close, so they can be
     ''' written back.
     ''' </summary>
     Private header, footer As String
@@ -16,7 +16,7 @@ Public Class frmPrintOutcomeSummary
     ''' <summary>
     ''' Restores the header and footer that were saved when the form loaded.
     ''' </summary>
-    Private Sub frmPrintOutcomeSummary_Leave(sender As Object, e As EventArgs) Handles Me.Leave
+    Private Sub frmPrintOutcomeSummary_Leave(sender As Object, e As EventArgs) Handles Me.Leave, Me.FormClosed
         ResetHeaderFooter()
 
     End Sub
@@ -288,6 +288,7 @@ Public Class frmPrintOutcomeSummary
             Me.header = regKey.GetValue("header", 0)
             regKey.SetValue("footer", "")
             regKey.SetValue("header", "")
+            regKey.Close()
 
         Catch ex As Exception
 
@@ -303,6 +304,7 @@ Public Class frmPrintOutcomeSummary
             ' is skipped.
             regKey.SetValue("footer", Me.footer)
             regKey.SetValue("header", Me.header)
+            regKey.Close()
         Catch ex As Exception
 
         End Try

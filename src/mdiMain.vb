@@ -34,7 +34,7 @@ Public Class mdiMain
     End Sub
 
     Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
-        End
+        Me.Close()
     End Sub
 
     Private Sub btnStandards_Click(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -67,4 +67,17 @@ Public Class CourseFileTests
         SaveData()
         Assert.Contains("<name>Saved</name>", IO.File.ReadAllText(FileName))
     End Sub
+
+    <Fact>
+    Public Sub ExitAsksToSaveAndWritesTheFile()
+        Dim FileName As String = NewCourse()
+        Course.CourseName = "Kept on exit"
+        Dim Main As New mdiMain
+        Answer(Sub(Welcome) Click(DirectCast(Welcome, frmWelcome).btnClose))
+        Main.Show()
+        Answer(DialogResult.Yes)
+        Main.mnuExit.PerformClick()
+        Assert.Equal({"Would you like to save any changes?"}, Messages)
+        Assert.Contains("<name>Kept on exit</name>", IO.File.ReadAllText(FileName))
+    End Sub
 End Class

@@ -70,6 +70,20 @@ Public Class CourseSetupTests
         ReadBack()
         Assert.Equal("Kickoff meeting", ActivityLog.Single().Activity)
 
+        Answer(Sub(Dialog)
+                   With DirectCast(Dialog, frmActivityLogModify)
+                       .dteDate.Value = Today.AddDays(1)
+                       .txtActivity.Text = "Review"
+                       Click(.btnSave)
+                   End With
+               End Sub)
+        Click(Log.btnAdd)
+        Answer(DialogResult.Yes)
+        Click(Log.btnRemove)
+        Assert.Equal("Kickoff meeting", ActivityLog.Single().Activity)
+        ReadBack()
+        Assert.Equal("Kickoff meeting", ActivityLog.Single().Activity)
+
         Log.dgvActivities.CurrentCell = Log.dgvActivities.Rows(0).Cells(0)
         Answer(DialogResult.Yes)
         Click(Log.btnRemove)

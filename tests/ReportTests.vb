@@ -52,6 +52,25 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub ReportBlanksThePrintHeaderAndFooterUntilItCloses()
+        SampleCourse()
+        Const PageSetup As String = "Software\\Microsoft\\Internet Explorer\\PageSetup"
+        With Microsoft.Win32.Registry.CurrentUser.CreateSubKey(PageSetup)
+            .SetValue("header", "&w")
+            .SetValue("footer", "&u")
+            .Close()
+        End With
+        Dim Value = Function(Name As String) Microsoft.Win32.Registry.CurrentUser.OpenSubKey(PageSetup).GetValue(Name)
+        Dim Main As New Form With {.IsMdiContainer = True}
+        Main.Show()
+        Dim Report As New frmPrintOutcomeSummary With {.ReportType = "COS", .MdiParent = Main}
+        Report.Show()
+        Assert.Equal("", Value("header"))
+        Report.Close()
+        Assert.Equal({"&w", "&u"}, {Value("header"), Value("footer")})
+    End Sub
+
+    <Fact>
     Public Sub AnalyzeMarksAMissingCourseNameAndCountsCompetencies()
         NewCourse()
         CourseLevel1 = {New Competency With {.Name = "a"}, New Competency With {.Name = "b"}, New Competency With {.Name = "c"}}
