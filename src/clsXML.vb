@@ -271,17 +271,15 @@ Public Class clsXML
 
         'declare local variables
         Dim myDoc As New System.Xml.XmlDocument
-        Dim myNode As Object = Nothing
         'load the XML document
         myDoc.XmlResolver = Nothing
         myDoc.Load(mdlSettings.XMLFileName)
 
         'select the XML nodes
-        Dim myNodeList As System.Xml.XmlNodeList = myDoc.SelectNodes(".//coreinformation/externalstandards/externalgroup")
         ' GetElementsByTagName matches at any depth, not only under externalstandards. The tag
         ' names that mark records (externalgroup, learningplan, activities, institution, course,
         ' instructor, level1standards and the rest) must therefore stay unique in the whole file.
-        myNodeList = myDoc.GetElementsByTagName("externalgroup")
+        Dim myNodeList As System.Xml.XmlNodeList = myDoc.GetElementsByTagName("externalgroup")
 
         'loop through the XML nodes and populate the array
         For Each myElement As System.Xml.XmlElement In myNodeList
@@ -326,15 +324,13 @@ Public Class clsXML
 
         'Declare local variables
         Dim myDoc As New System.Xml.XmlDocument
-        Dim myNode As Object = Nothing
         'load the xml document
         myDoc.XmlResolver = Nothing
         myDoc.Load(mdlSettings.XMLFileName)
 
         'select the xml nodes
-        Dim myNodeList As System.Xml.XmlNodeList = myDoc.SelectNodes(".//coreinformation/learningplans/learningplan")
         ' learningplans is a different tag name, so only the individual plans match here.
-        myNodeList = myDoc.GetElementsByTagName("learningplan")
+        Dim myNodeList As System.Xml.XmlNodeList = myDoc.GetElementsByTagName("learningplan")
 
         'loop through the xml nodes and populate the array
         For Each X As System.Xml.XmlElement In myNodeList
@@ -405,16 +401,14 @@ Public Class clsXML
 
         'Declare local variables
         Dim myDoc As New System.Xml.XmlDocument
-        Dim myNode As Object = Nothing
         'load the xml document
         myDoc.XmlResolver = Nothing
         myDoc.Load(mdlSettings.XMLFileName)
 
         'select the xml nodes
-        Dim myNodeList As System.Xml.XmlNodeList = myDoc.SelectNodes(".//coreinformation/activitylog/activities")
         ' Only the activity log uses the tag activities. The activities inside a learning plan are
         ' written as learningactivities, so they are not counted here.
-        myNodeList = myDoc.GetElementsByTagName("activities")
+        Dim myNodeList As System.Xml.XmlNodeList = myDoc.GetElementsByTagName("activities")
 
         'loop through the xml nodes and populate the array
         For Each X As System.Xml.XmlElement In myNodeList
@@ -435,14 +429,12 @@ Public Class clsXML
 
         'Declare local variables
         Dim myDoc As New System.Xml.XmlDocument
-        Dim myNode As Object = Nothing
         'load the xml document
         myDoc.XmlResolver = Nothing
         myDoc.Load(mdlSettings.XMLFileName)
 
         'select the xml nodes
-        Dim myNodeList As System.Xml.XmlNodeList = myDoc.SelectNodes(".//coreinformation/institution")
-        myNodeList = myDoc.GetElementsByTagName("institution")
+        Dim myNodeList As System.Xml.XmlNodeList = myDoc.GetElementsByTagName("institution")
 
         'loop through the xml nodes and populate the institution information
         For Each X As System.Xml.XmlElement In myNodeList
@@ -464,14 +456,12 @@ Public Class clsXML
 
         'Declare local variables
         Dim myDoc As New System.Xml.XmlDocument
-        Dim myNode As Object = Nothing
         'load the xml document
         myDoc.XmlResolver = Nothing
         myDoc.Load(mdlSettings.XMLFileName)
 
         'select the xml nodes
-        Dim myNodeList As System.Xml.XmlNodeList = myDoc.SelectNodes(".//coreinformation/course")
-        myNodeList = myDoc.GetElementsByTagName("course")
+        Dim myNodeList As System.Xml.XmlNodeList = myDoc.GetElementsByTagName("course")
 
         'loop through the xml nodes and populate the course information
         For Each X As System.Xml.XmlElement In myNodeList
@@ -494,14 +484,12 @@ Public Class clsXML
 
         'Declare local variables
         Dim myDoc As New System.Xml.XmlDocument
-        Dim myNode As Object = Nothing
         'load the xml document
         myDoc.XmlResolver = Nothing
         myDoc.Load(mdlSettings.XMLFileName)
 
         'select the xml nodes
-        Dim myNodeList As System.Xml.XmlNodeList = myDoc.SelectNodes(".//coreinformation/instructor")
-        myNodeList = myDoc.GetElementsByTagName("instructor")
+        Dim myNodeList As System.Xml.XmlNodeList = myDoc.GetElementsByTagName("instructor")
 
         'loop through the xml nodes and populate the instructor information
         For Each X As System.Xml.XmlElement In myNodeList
@@ -526,14 +514,12 @@ Public Class clsXML
 
         'Declare local variables
         Dim myDoc As New System.Xml.XmlDocument
-        Dim myNode As Object = Nothing
         'load the XML document
         myDoc.XmlResolver = Nothing
         myDoc.Load(mdlSettings.XMLFileName)
 
         'select the XML nodes
-        Dim myNodeList As System.Xml.XmlNodeList = myDoc.SelectNodes(".//coreinformation/level1/level1standards")
-        myNodeList = myDoc.GetElementsByTagName("level1standards")
+        Dim myNodeList As System.Xml.XmlNodeList = myDoc.GetElementsByTagName("level1standards")
 
         'loop through the nodes and populate the array
         For Each L1 As System.Xml.XmlElement In myNodeList
@@ -563,14 +549,12 @@ Public Class clsXML
 
         'Declare local variables
         Dim myDoc As New System.Xml.XmlDocument
-        Dim myNode As Object = Nothing
         'load the xml document
         myDoc.XmlResolver = Nothing
         myDoc.Load(mdlSettings.XMLFileName)
 
         'select the XML nodes
-        Dim myNodeList As System.Xml.XmlNodeList = myDoc.SelectNodes(".//coreinformation/level2/level2standards")
-        myNodeList = myDoc.GetElementsByTagName("level2standards")
+        Dim myNodeList As System.Xml.XmlNodeList = myDoc.GetElementsByTagName("level2standards")
 
         'loop through the nodes and populate the array
         For Each L2 As System.Xml.XmlElement In myNodeList
@@ -600,14 +584,12 @@ Public Class clsXML
 
         'Declare local variables
         Dim myDoc As New System.Xml.XmlDocument
-        Dim myNode As Object = Nothing
         'load the xml document
         myDoc.XmlResolver = Nothing
         myDoc.Load(mdlSettings.XMLFileName)
 
         'select the XML nodes
-        Dim myNodeList As System.Xml.XmlNodeList = myDoc.SelectNodes(".//coreinformation/level3/level3standards")
-        myNodeList = myDoc.GetElementsByTagName("level3standards")
+        Dim myNodeList As System.Xml.XmlNodeList = myDoc.GetElementsByTagName("level3standards")
 
         'loop through the nodes and populate the array
         For Each L3 As System.Xml.XmlElement In myNodeList
