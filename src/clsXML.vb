@@ -27,7 +27,7 @@ Public Class clsXML
     ''' Escapes the five XML special characters so that free text cannot break the hand-built
     ''' markup. For example, "R&amp;D &lt;1&gt;" becomes "R&amp;amp;D &amp;lt;1&amp;gt;".
     ''' </summary>
-    Public Function RemoveIllegalCharacters(ByVal myString As String)
+    Public Function RemoveIllegalCharacters(ByVal myString As String) As String
         'Purpose: Identifies and removes illegal XML characters 
         '         from the passed string
 
@@ -47,7 +47,7 @@ Public Class clsXML
     ''' There is no Nothing check here, unlike RemoveIllegalCharacters. A Nothing argument throws at
     ''' the first Contains.
     ''' </summary>
-    Public Function ReplaceIllegalCharacters(ByVal myString As String)
+    Public Function ReplaceIllegalCharacters(ByVal myString As String) As String
         'Purpose: Identifies and replaces illegal XML characters 
         '         with legal character equivalents
 
@@ -290,8 +290,8 @@ Public Class clsXML
             With mdlData.ExternalStandards(mdlData.ExternalStandards.Length - 1)
                 'Get the external group information
                 .GroupID = CLng(ReplaceIllegalCharacters(myElement.Item("groupid").InnerText))
-                .ExternalGroup = CStr(ReplaceIllegalCharacters(myElement.Item("name").InnerText))
-                .ExternalGroupDescription = CStr(ReplaceIllegalCharacters(myElement.Item("description").InnerText))
+                .ExternalGroup = ReplaceIllegalCharacters(myElement.Item("name").InnerText)
+                .ExternalGroupDescription = ReplaceIllegalCharacters(myElement.Item("description").InnerText)
 
                 'Get the standards sub-nodes
                 Dim standardNodes As System.Xml.XmlNodeList = myElement.SelectNodes("standards")
@@ -300,15 +300,15 @@ Public Class clsXML
                 ReDim .Standard(-1)
 
                 'loop and populate the standards
-                For Each School In standardNodes
-                    ' School, Y, A and AS1 are untyped, so School("standardid").innertext is a
-                    ' late-bound call on an XmlElement. This needs Option Strict Off, and a
-                    ' misspelt member fails only at run time.
+                For Each StandardNode In standardNodes
+                    ' StandardNode, LinkNode, ActivityNode and AssessmentNode are untyped, so
+                    ' StandardNode("standardid").innertext is a late-bound call on an XmlElement.
+                    ' This needs Option Strict Off, and a misspelt member fails only at run time.
                     ReDim Preserve .Standard(.Standard.Length)
-                    .Standard(.Standard.Length - 1).StandardID = CLng(ReplaceIllegalCharacters(CStr(School("standardid").innertext)))
-                    .Standard(.Standard.Length - 1).Standard = CStr(ReplaceIllegalCharacters(CStr(School("standard").innertext)))
-                    .Standard(.Standard.Length - 1).Description = CStr(ReplaceIllegalCharacters(CStr(School("description").innertext)))
-                    .Standard(.Standard.Length - 1).Include = CBool(ReplaceIllegalCharacters(CStr(School("include").innertext)))
+                    .Standard(.Standard.Length - 1).StandardID = CLng(ReplaceIllegalCharacters(StandardNode("standardid").innertext))
+                    .Standard(.Standard.Length - 1).Standard = ReplaceIllegalCharacters(StandardNode("standard").innertext)
+                    .Standard(.Standard.Length - 1).Description = ReplaceIllegalCharacters(StandardNode("description").innertext)
+                    .Standard(.Standard.Length - 1).Include = CBool(ReplaceIllegalCharacters(StandardNode("include").innertext))
                 Next
             End With
         Next myElement
@@ -339,8 +339,8 @@ Public Class clsXML
             With mdlData.LearningPlan(mdlData.LearningPlan.Length - 1)
                 'get the plan information
                 .PlanID = CLng(ReplaceIllegalCharacters(X.Item("planid").InnerText))
-                .Name = CStr(ReplaceIllegalCharacters(X.Item("name").InnerText))
-                .Overview = CStr(ReplaceIllegalCharacters(X.Item("overview").InnerText))
+                .Name = ReplaceIllegalCharacters(X.Item("name").InnerText)
+                .Overview = ReplaceIllegalCharacters(X.Item("overview").InnerText)
                 ' Order goes through Val, so a blank value reads as 0 and "3rd" reads as 3 instead
                 ' of throwing. PlanID above must be a valid number or CLng throws.
                 .Order = CLng(Val(X.Item("order").InnerText))
@@ -350,43 +350,43 @@ Public Class clsXML
                 'resize the child array
                 ReDim .StandardLinks(-1)
                 'loop through the nodelist
-                For Each Y In myStandardLinksNode
+                For Each LinkNode In myStandardLinksNode
                     'resize the child array
                     ReDim Preserve .StandardLinks(.StandardLinks.Length)
 
                     'get the linked standard information
-                    .StandardLinks(.StandardLinks.Length - 1) = CLng(Y("id").innerText)
+                    .StandardLinks(.StandardLinks.Length - 1) = CLng(LinkNode("id").innerText)
                 Next
                 'get the learning activities
                 Dim myActivitiesNode As System.Xml.XmlNodeList = X.SelectNodes("learningactivities")
                 'resize the child array
                 ReDim .Activities(-1)
                 'loop through the nodelist
-                For Each A In myActivitiesNode
+                For Each ActivityNode In myActivitiesNode
                     'resize the child array
                     ReDim Preserve .Activities(.Activities.Length)
 
                     'get the activity information
-                    .Activities(.Activities.Length - 1).ActivityID = CLng(A("id").innerText)
-                    .Activities(.Activities.Length - 1).Name = CStr(ReplaceIllegalCharacters(CStr(A("name").innerText)))
-                    .Activities(.Activities.Length - 1).Notes = CStr(ReplaceIllegalCharacters(CStr(A("notes").innerText)))
-                    .Activities(.Activities.Length - 1).Order = CLng(Val(A("order").innerText))
+                    .Activities(.Activities.Length - 1).ActivityID = CLng(ActivityNode("id").innerText)
+                    .Activities(.Activities.Length - 1).Name = ReplaceIllegalCharacters(ActivityNode("name").innerText)
+                    .Activities(.Activities.Length - 1).Notes = ReplaceIllegalCharacters(ActivityNode("notes").innerText)
+                    .Activities(.Activities.Length - 1).Order = CLng(Val(ActivityNode("order").innerText))
                 Next
                 'get the assessments
                 Dim myAssessmentsNode As System.Xml.XmlNodeList = X.SelectNodes("assessments")
                 'resize the child array
                 ReDim .Assessments(-1)
                 'loop through the nodelist
-                For Each AS1 In myAssessmentsNode
+                For Each AssessmentNode In myAssessmentsNode
                     'resize the child array
                     ReDim Preserve .Assessments(.Assessments.Length)
 
                     'get the assessment information
-                    .Assessments(.Assessments.Length - 1).AssessmentID = CLng(AS1("id").innerText)
-                    .Assessments(.Assessments.Length - 1).Name = CStr(ReplaceIllegalCharacters(CStr(AS1("name").innerText)))
-                    .Assessments(.Assessments.Length - 1).Notes = CStr(ReplaceIllegalCharacters(CStr(AS1("notes").innerText)))
-                    .Assessments(.Assessments.Length - 1).Scale = CStr(ReplaceIllegalCharacters(CStr(AS1("scale").innerText)))
-                    .Assessments(.Assessments.Length - 1).Order = CLng(Val(AS1("order").innerText))
+                    .Assessments(.Assessments.Length - 1).AssessmentID = CLng(AssessmentNode("id").innerText)
+                    .Assessments(.Assessments.Length - 1).Name = ReplaceIllegalCharacters(AssessmentNode("name").innerText)
+                    .Assessments(.Assessments.Length - 1).Notes = ReplaceIllegalCharacters(AssessmentNode("notes").innerText)
+                    .Assessments(.Assessments.Length - 1).Scale = ReplaceIllegalCharacters(AssessmentNode("scale").innerText)
+                    .Assessments(.Assessments.Length - 1).Order = CLng(Val(AssessmentNode("order").innerText))
                 Next
             End With
         Next
@@ -418,8 +418,8 @@ Public Class clsXML
             'get the activity log information
             With mdlData.ActivityLog(mdlData.ActivityLog.Length - 1)
                 .ActivityDate = CDate(X.Item("activitydate").innertext)
-                .Activity = CStr(ReplaceIllegalCharacters(X.Item("activity").InnerText))
-                .Notes = CStr(ReplaceIllegalCharacters(X.Item("notes").InnerText))
+                .Activity = ReplaceIllegalCharacters(X.Item("activity").InnerText)
+                .Notes = ReplaceIllegalCharacters(X.Item("notes").InnerText)
             End With
         Next X
     End Sub 'ReadActivityLog
@@ -442,11 +442,11 @@ Public Class clsXML
             ' previous values in place. If there are several institution elements, the last one
             ' wins.
             With mdlData.Institution
-                .InstitutionName = CStr(ReplaceIllegalCharacters(X.Item("name").innertext))
-                .StreetAddress = CStr(ReplaceIllegalCharacters(X.Item("streetaddress").innertext))
-                .City = CStr(ReplaceIllegalCharacters(X.Item("city").innertext))
-                .State = CStr(ReplaceIllegalCharacters(X.Item("state").innertext))
-                .ZipCode = CStr(ReplaceIllegalCharacters(X.Item("zipcode").innertext))
+                .InstitutionName = ReplaceIllegalCharacters(X.Item("name").innertext)
+                .StreetAddress = ReplaceIllegalCharacters(X.Item("streetaddress").innertext)
+                .City = ReplaceIllegalCharacters(X.Item("city").innertext)
+                .State = ReplaceIllegalCharacters(X.Item("state").innertext)
+                .ZipCode = ReplaceIllegalCharacters(X.Item("zipcode").innertext)
             End With
         Next X
     End Sub 'ReadInstitution
@@ -468,13 +468,13 @@ Public Class clsXML
             ' As with the institution, a missing course element leaves the previous course values,
             ' and the last of several wins.
             With mdlData.Course
-                .CourseName = CStr(ReplaceIllegalCharacters(X.Item("name").innertext))
-                .CourseNumber = CStr(ReplaceIllegalCharacters(X.Item("number").innertext))
-                .Description = CStr(ReplaceIllegalCharacters(X.Item("description").innertext))
+                .CourseName = ReplaceIllegalCharacters(X.Item("name").innertext)
+                .CourseNumber = ReplaceIllegalCharacters(X.Item("number").innertext)
+                .Description = ReplaceIllegalCharacters(X.Item("description").innertext)
                 .CreditHours = CDec(ReplaceIllegalCharacters(X.Item("credithours").innertext))
                 .ContactHours = CDec(ReplaceIllegalCharacters(X.Item("contacthours").innertext))
-                .PreRequisite = CStr(ReplaceIllegalCharacters(X.Item("prerequisite").innertext))
-                .Notes = CStr(ReplaceIllegalCharacters(X.Item("notes").innertext))
+                .PreRequisite = ReplaceIllegalCharacters(X.Item("prerequisite").innertext)
+                .Notes = ReplaceIllegalCharacters(X.Item("notes").innertext)
             End With
         Next X
     End Sub 'ReadCourseInformation
@@ -496,10 +496,10 @@ Public Class clsXML
             ' As with the institution, a missing instructor element leaves the previous values,
             ' and the last of several wins.
             With mdlData.Instructor
-                .Name = CStr(ReplaceIllegalCharacters(X.Item("name").innertext))
-                .Telephone = CStr(ReplaceIllegalCharacters(X.Item("telephone").innertext))
-                .Fax = CStr(ReplaceIllegalCharacters(X.Item("fax").innertext))
-                .Email = CStr(ReplaceIllegalCharacters(X.Item("email").innertext))
+                .Name = ReplaceIllegalCharacters(X.Item("name").innertext)
+                .Telephone = ReplaceIllegalCharacters(X.Item("telephone").innertext)
+                .Fax = ReplaceIllegalCharacters(X.Item("fax").innertext)
+                .Email = ReplaceIllegalCharacters(X.Item("email").innertext)
             End With
         Next X
     End Sub 'ReadInstructor
@@ -531,9 +531,9 @@ Public Class clsXML
                 ' The id is not passed through ReplaceIllegalCharacters. CLng throws if the text
                 ' is not numeric.
                 .LevelID = CLng(L1.Item("standardid").InnerText)
-                .Name = CStr(ReplaceIllegalCharacters(L1.Item("standard").innertext))
-                .Notes = CStr(ReplaceIllegalCharacters(L1.Item("notes").innertext))
-                .Link = CStr(ReplaceIllegalCharacters(L1.Item("link").innertext))
+                .Name = ReplaceIllegalCharacters(L1.Item("standard").innertext)
+                .Notes = ReplaceIllegalCharacters(L1.Item("notes").innertext)
+                .Link = ReplaceIllegalCharacters(L1.Item("link").innertext)
             End With
 
         Next L1
@@ -564,8 +564,8 @@ Public Class clsXML
             'get the standard information
             With mdlData.CourseLevel2(mdlData.CourseLevel2.Length - 1)
                 .LevelID = CLng(L2.Item("standardid").InnerText)
-                .Name = CStr(ReplaceIllegalCharacters(L2.Item("standard").innertext))
-                .Notes = CStr(ReplaceIllegalCharacters(L2.Item("notes").innertext))
+                .Name = ReplaceIllegalCharacters(L2.Item("standard").innertext)
+                .Notes = ReplaceIllegalCharacters(L2.Item("notes").innertext)
                 ' Link in levels 2 and 3 is read as a number and turned back into text. "04"
                 ' becomes "4" and non-numeric text becomes "0". Level 1 keeps the link text as
                 ' written.
@@ -599,8 +599,8 @@ Public Class clsXML
             'get the standard information
             With mdlData.CourseLevel3(mdlData.CourseLevel3.Length - 1)
                 .LevelID = CLng(L3.Item("standardid").InnerText)
-                .Name = CStr(ReplaceIllegalCharacters(L3.Item("standard").innertext))
-                .Notes = CStr(ReplaceIllegalCharacters(L3.Item("notes").innertext))
+                .Name = ReplaceIllegalCharacters(L3.Item("standard").innertext)
+                .Notes = ReplaceIllegalCharacters(L3.Item("notes").innertext)
                 .Link = CStr(Val(L3.Item("link").InnerText))
             End With
         Next L3
