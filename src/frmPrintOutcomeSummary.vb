@@ -281,7 +281,7 @@ Public Class frmPrintOutcomeSummary
             Dim regKey As RegistryKey
             ' If the key does not exist, regKey is Nothing. The call then throws and is swallowed,
             ' and nothing is changed.
-            regKey = Registry.CurrentUser.OpenSubKey("Software\\Microsoft\\Internet Explorer\\PageSetup", True)
+            regKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup", True)
             ' The old values must be read before they are cleared below, or the restore would
             ' write back blanks.
             Me.footer = regKey.GetValue("footer", 0)
@@ -299,7 +299,7 @@ Public Class frmPrintOutcomeSummary
     Private Sub ResetHeaderFooter()
         Try
             Dim regKey As RegistryKey
-            regKey = Registry.CurrentUser.OpenSubKey("Software\\Microsoft\\Internet Explorer\\PageSetup", True)
+            regKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup", True)
             ' If the values were never saved they are Nothing, so SetValue throws and the restore
             ' is skipped.
             regKey.SetValue("footer", Me.footer)

@@ -54,7 +54,7 @@ Public Class ReportTests
     <Fact>
     Public Sub ReportBlanksThePrintHeaderAndFooterUntilItCloses()
         SampleCourse()
-        Const PageSetup As String = "Software\\Microsoft\\Internet Explorer\\PageSetup"
+        Const PageSetup As String = "Software\Microsoft\Internet Explorer\PageSetup"
         With Microsoft.Win32.Registry.CurrentUser.CreateSubKey(PageSetup)
             .SetValue("header", "&w")
             .SetValue("footer", "&u")
