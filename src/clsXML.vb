@@ -257,7 +257,7 @@ Public Class clsXML
         End Try
 
         'update the form title
-        mdiMain.Text = "Velrerel Curriculum Design - " & mdlSettings.XMLFileName
+        mdiMain.Text = mdlSettings.ApplicationName & " - " & mdlSettings.XMLFileName
     End Sub 'WriteData
 
     Private Sub ReadExternalStandards()

@@ -41,7 +41,7 @@ Partial Class mdiMain
         Me.mnuExternalGroups = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuInstructor = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuInstitution = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuActivitiyDropDown = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuActivityDropDown = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuFileActivity = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuReportsDropDown = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuOutcomeSummary = New System.Windows.Forms.ToolStripMenuItem()
@@ -54,7 +54,7 @@ Partial Class mdiMain
         '
         'MenuStrip
         '
-        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenu, Me.mnuCourseDropDown, Me.mnuBackgroundDropDown, Me.mnuActivitiyDropDown, Me.mnuReportsDropDown})
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenu, Me.mnuCourseDropDown, Me.mnuBackgroundDropDown, Me.mnuActivityDropDown, Me.mnuReportsDropDown})
         Me.MenuStrip.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip.Name = "MenuStrip"
         Me.MenuStrip.Size = New System.Drawing.Size(632, 24)
@@ -168,12 +168,12 @@ Partial Class mdiMain
         Me.mnuInstitution.Size = New System.Drawing.Size(156, 22)
         Me.mnuInstitution.Text = "Institution"
         '
-        'mnuActivitiyDropDown
+        'mnuActivityDropDown
         '
-        Me.mnuActivitiyDropDown.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFileActivity})
-        Me.mnuActivitiyDropDown.Name = "mnuActivitiyDropDown"
-        Me.mnuActivitiyDropDown.Size = New System.Drawing.Size(82, 20)
-        Me.mnuActivitiyDropDown.Text = "Activity Log"
+        Me.mnuActivityDropDown.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFileActivity})
+        Me.mnuActivityDropDown.Name = "mnuActivityDropDown"
+        Me.mnuActivityDropDown.Size = New System.Drawing.Size(82, 20)
+        Me.mnuActivityDropDown.Text = "Activity Log"
         '
         'mnuFileActivity
         '
@@ -249,7 +249,7 @@ Partial Class mdiMain
     Friend WithEvents mnuExternalGroups As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuInstructor As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LearningPlansToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mnuActivitiyDropDown As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuActivityDropDown As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuFileActivity As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuReportsDropDown As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuOutcomeSummary As System.Windows.Forms.ToolStripMenuItem

@@ -33,7 +33,7 @@ Public Class mdiMain
         End If
     End Sub
 
-    Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         Me.Close()
     End Sub
 
@@ -151,7 +151,7 @@ Public Class mdiMain
             frmCourseInformation.BringToFront()
         End If
         ' With no file name the title ends in " - ".
-        Me.Text = "Velrerel Curriculum Design - " & XMLFileName
+        Me.Text = ApplicationName & " - " & XMLFileName
         'dispose of the welcome form
         frmWelcome.Dispose()
     End Sub
@@ -162,7 +162,7 @@ Public Class mdiMain
     Private Sub MenuVisible(ByVal IsVisible As Boolean)
         mnuCourseDropDown.Visible = IsVisible
         mnuBackgroundDropDown.Visible = IsVisible
-        mnuActivitiyDropDown.Visible = IsVisible
+        mnuActivityDropDown.Visible = IsVisible
         SaveAsToolStripMenuItem.Visible = IsVisible
         SaveToolStripMenuItem.Visible = IsVisible
         ToolStripSeparator3.Visible = IsVisible
