@@ -3,15 +3,13 @@ Public Class mdiMain
 
     Private Sub OpenFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         Dim OpenFileDialog As New OpenFileDialog
-        Dim strFileName As String
         OpenFileDialog.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         OpenFileDialog.Filter = "Velrerel Curriculum Development (*.mcd)|*.mcd"
         ' Cancelling leaves XMLFileName and the menus unchanged.
         If OpenFileDialog.ShowDialog(Me) = DialogResult.OK Then
-            strFileName = OpenFileDialog.FileName
             ' XMLFileName is set before clsXML is created because GetData is given no path of its
             ' own.
-            XMLFileName = strFileName
+            XMLFileName = OpenFileDialog.FileName
             Dim xml As New clsXML()
             xml.GetData()
             Call MenuVisible(True)
@@ -19,15 +17,13 @@ Public Class mdiMain
     End Sub
 
     Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
-        Dim strFileName As String
         Dim SaveFileDialog As New SaveFileDialog()
         SaveFileDialog.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         SaveFileDialog.Filter = "Velrerel Curriculum Development (*.mcd)|*.mcd"
         If SaveFileDialog.ShowDialog(Me) = DialogResult.OK Then
-            strFileName = SaveFileDialog.FileName
             ' From here on XMLFileName names the new file, so later saves and the closing prompt
             ' use it.
-            XMLFileName = strFileName
+            XMLFileName = SaveFileDialog.FileName
             Dim xml As New clsXML()
             xml.WriteData()
         End If
@@ -99,13 +95,11 @@ Public Class mdiMain
     ''' current file and menus as they were.
     ''' </summary>
     Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
-        Dim strFileName As String
         Dim SaveFileDialog As New SaveFileDialog()
         SaveFileDialog.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         SaveFileDialog.Filter = "Velrerel Curriculum Development (*.mcd)|*.mcd"
         If SaveFileDialog.ShowDialog(Me) = DialogResult.OK Then
-            strFileName = SaveFileDialog.FileName
-            XMLFileName = strFileName
+            XMLFileName = SaveFileDialog.FileName
             Call MenuVisible(True)
             frmCourseInformation.MdiParent = Me
             frmCourseInformation.Show()

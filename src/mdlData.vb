@@ -22,8 +22,7 @@ Module mdlData
             SaveDialog.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
             SaveDialog.Filter = "Velrerel Curriculum Development (*.mcd)|*.mcd"
             If SaveDialog.ShowDialog() = DialogResult.OK Then
-                Dim FileName As String = SaveDialog.FileName
-                XMLFileName = FileName
+                XMLFileName = SaveDialog.FileName
             End If
         End If
         ' Checked again so that a cancelled dialog leaves XMLFileName empty and nothing is
